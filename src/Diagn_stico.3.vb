@@ -11,8 +11,8 @@ Partial Public Class Diagnóstico
     ''' </summary>
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles ButSugestão.Click
         ' Checked first so that an empty pulse with no organ shows only the fullness rule. Every
-        ' later branch reached with no organ has a non-empty pulse. A padded fullness value enters
-        ' this branch but matches none of its cases, and then the labels keep their earlier text.
+        ' later branch reached with no organ has a non-empty pulse. A padded fullness value takes
+        ' the same case as its plain form.
         If LbPulsoD.Text = "" And LbMOD1.Text = "" Then
             If LbPlenD.Text = "YANG" Then
                 LbSugD1.Text = "Sedar IG e Ton Pul"
@@ -20,11 +20,11 @@ Partial Public Class Diagnóstico
                 ' beside the new suggestion.
                 LbSugD2.Text = ""
                 LbSugD3.Text = ""
-            ElseIf LbPlenD.Text = "YIN" Then
+            ElseIf LbPlenD.Text = "YIN" Or LbPlenD.Text = "   YIN   " Then
                 LbSugD1.Text = "Sedar Baço e Ton Rim"
                 LbSugD2.Text = ""
                 LbSugD3.Text = ""
-            ElseIf LbPlenD.Text = "RIM" Then
+            ElseIf LbPlenD.Text = "RIM" Or LbPlenD.Text = "   RIM   " Then
                 LbSugD1.Text = "Sed ID e TA / Ton Cor e PC"
                 LbSugD2.Text = ""
                 LbSugD3.Text = ""
@@ -146,6 +146,7 @@ Partial Public Class Diagnóstico
                 LbSugD2.Text = ""
             End If
         ElseIf LbPlenD.Text = "YANG" And LbPulsoD.Text = "" Then
+            LbSugD3.Text = ""
             If LbMOD1.Text = "Fígado" Then
                 LbSugD1.Text = "Sedar IG / Ton Pul"
                 LbSugD2.Text = "Sedar Fígado"
@@ -269,6 +270,7 @@ Partial Public Class Diagnóstico
                 LbSugD2.Text = ""
             End If
         ElseIf LbPlenD.Text = "YIN" And LbPulsoD.Text = "" Or LbPlenD.Text = "   YIN   " And LbPulsoD.Text = "" Then
+            LbSugD3.Text = ""
             If LbMOD1.Text = "Fígado" Then
                 LbSugD1.Text = "Sedar Baço / Ton Rim"
                 LbSugD2.Text = "Tonificar Fígado"
@@ -392,6 +394,7 @@ Partial Public Class Diagnóstico
                 LbSugD2.Text = ""
             End If
         ElseIf LbPlenD.Text = "RIM" And LbPulsoD.Text = "" Or LbPlenD.Text = "   RIM   " And LbPulsoD.Text = "" Then
+            LbSugD3.Text = ""
             If LbMOD1.Text = "Fígado" Then
                 LbSugD1.Text = "Sed ID e TA / Ton Cor e PC"
                 LbSugD2.Text = "Sedar Fígado"
@@ -417,7 +420,7 @@ Partial Public Class Diagnóstico
                 LbSugD1.Text = "Sed TA / Ton Cor e PC"
                 LbSugD2.Text = "Sedar Int. Delgado"
             ElseIf LbMOD1.Text = "Triplo Aquecedor" Then
-                LbSugD1.Text = "Sed ID e TA / Ton Cor e PC"
+                LbSugD1.Text = "Sed ID / Ton Cor e PC"
                 LbSugD2.Text = "Sedar Trip. Aquecedor"
             ElseIf LbMOD1.Text = "Estômago" Then
                 LbSugD1.Text = "Sed ID e TA / Ton Cor e PC"

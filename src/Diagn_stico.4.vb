@@ -7,8 +7,8 @@ Partial Public Class Diagnóstico
     ''' suggestion lines. LbSugE1 holds the general treatment, LbSugE2 the organ treatment and
     ''' LbSugE3 the point pair for the pulse. Every test is an exact text match, so spacing and
     ''' accents in the labels must be exactly as written here. Branches are tried in order and the
-    ''' first match wins. An inner value that matches nothing leaves the three labels as they were;
-    ''' only the final Else clears them.
+    ''' first match wins. An inner value that matches nothing leaves LbSugE1 and LbSugE2 as they
+    ''' were; only the final Else clears all three.
     ''' </summary>
     Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
@@ -17,11 +17,11 @@ Partial Public Class Diagnóstico
                 LbSugE1.Text = "Sedar IG e Ton Pul"
                 LbSugE2.Text = ""
                 LbSugE3.Text = ""
-            ElseIf LbPlenE.Text = "YIN" Then
+            ElseIf LbPlenE.Text = "YIN" Or LbPlenE.Text = "   YIN   " Then
                 LbSugE1.Text = "Sedar Baço e Ton Rim"
                 LbSugE2.Text = ""
                 LbSugE3.Text = ""
-            ElseIf LbPlenE.Text = "RIM" Then
+            ElseIf LbPlenE.Text = "RIM" Or LbPlenE.Text = "   RIM   " Then
                 LbSugE1.Text = "Sed ID e TA / Ton Cor e PC"
                 LbSugE2.Text = ""
                 LbSugE3.Text = ""
@@ -144,6 +144,7 @@ Partial Public Class Diagnóstico
             End If
 
         ElseIf LbPlenE.Text = "YANG" And LbPulsoE.Text = "" Then
+            LbSugE3.Text = ""
             If LbMOE1.Text = "Fígado" Then
                 LbSugE1.Text = "Sedar IG / Ton Pul"
                 LbSugE2.Text = "Sedar Fígado"
@@ -266,6 +267,7 @@ Partial Public Class Diagnóstico
                 LbSugE2.Text = ""
             End If
         ElseIf LbPlenE.Text = "YIN" And LbPulsoE.Text = "" Or LbPlenE.Text = "   YIN   " And LbPulsoE.Text = "" Then
+            LbSugE3.Text = ""
 
             If LbMOE1.Text = "Fígado" Then
                 LbSugE1.Text = "Sedar Baço / Ton Rim"
@@ -388,6 +390,7 @@ Partial Public Class Diagnóstico
                 LbSugE2.Text = ""
             End If
         ElseIf LbPlenE.Text = "RIM" And LbPulsoE.Text = "" Or LbPlenE.Text = "   RIM   " And LbPulsoE.Text = "" Then
+            LbSugE3.Text = ""
             If LbMOE1.Text = "Fígado" Then
                 LbSugE1.Text = "Sed ID e TA / Ton Cor e PC"
                 LbSugE2.Text = "Sedar Fígado"
@@ -413,7 +416,7 @@ Partial Public Class Diagnóstico
                 LbSugE1.Text = "Sed TA / Ton Cor e PC"
                 LbSugE2.Text = "Sedar Int. Delgado"
             ElseIf LbMOE1.Text = "Triplo Aquecedor" Then
-                LbSugE1.Text = "Sed ID e TA / Ton Cor e PC"
+                LbSugE1.Text = "Sed ID / Ton Cor e PC"
                 LbSugE2.Text = "Sedar Trip. Aquecedor"
             ElseIf LbMOE1.Text = "Estômago" Then
                 LbSugE1.Text = "Sed ID e TA / Ton Cor e PC"

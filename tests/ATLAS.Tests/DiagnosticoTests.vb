@@ -114,21 +114,30 @@ Public Class DiagnosticoTests
     End Sub
 
     ''' <summary>
-    ''' The suggestion branches: fullness alone, fullness with a pulse and no organ, the padded
-    ''' fullness with pulse and organ, and a "?" fullness with a pulse, which clears every line.
+    ''' The suggestion branches on both sides, each after an earlier click left "old" in every
+    ''' line: fullness alone (plain and padded), fullness with a pulse and no organ, the padded
+    ''' fullness with pulse and organ, each fullness with an organ and no pulse, and a "?" fullness
+    ''' with a pulse, which clears every line.
     ''' </summary>
     <Theory>
-    <InlineData("2", "", 0, "Sedar IG e Ton Pul", "", "")>
-    <InlineData("1", "YANG", 0, "Sedar Baço e Ton Rim", "", "Ton (L4) e Sed (M31)")>
+    <InlineData("24", "", 0, "Sedar IG e Ton Pul", "", "")>
+    <InlineData("", "", 0, "Sedar Baço e Ton Rim", "", "")>
+    <InlineData("12345", "", 0, "Sed ID e TA / Ton Cor e PC", "", "")>
+    <InlineData("15", "YANG", 0, "Sedar Baço e Ton Rim", "", "Ton (L4) e Sed (M31)")>
     <InlineData("", "YIN", 10, "Sedar Baço", "Tonificar Rim", "Ton (C8) e Sed (J2)")>
+    <InlineData("24", "", 12, "Sedar IG / Ton Pul", "Sedar Fígado", "")>
+    <InlineData("15", "", 12, "Sedar Baço / Ton Rim", "Tonificar Fígado", "")>
+    <InlineData("3", "", 12, "Sed ID e TA / Ton Cor e PC", "Sedar Fígado", "")>
     <InlineData("12", "YANG", 0, "", "", "")>
     Public Sub Sugestao_FollowsFullnessPulseAndOrgan(boxes As String, pulse As String, organ As Integer, line1 As String, line2 As String, line3 As String)
         Plenitude(boxes)
-        If pulse = "YANG" Then D.RadButPulCarD.Checked = True
-        If pulse = "YIN" Then D.RadButPulRadD.Checked = True
-        If organ > 0 Then D.ComboBoxMOD.SelectedIndex = organ
+        If pulse = "YANG" Then D.RadButPulCarD.Checked = True : D.RadButPulCarE.Checked = True
+        If pulse = "YIN" Then D.RadButPulRadD.Checked = True : D.RadButPulRadE.Checked = True
+        If organ > 0 Then D.ComboBoxMOD.SelectedIndex = organ : D.ComboBoxMOE.SelectedIndex = organ
         SetSuggestions("old")
         D.ButSugestão.PerformClick()
+        D.Button1.PerformClick()
         Assert.Equal({line1, line2, line3}, SugD())
+        Assert.Equal({line1, line2, line3}, SugE())
     End Sub
 End Class
