@@ -12,9 +12,6 @@ Namespace My.Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
@@ -24,115 +21,105 @@ Namespace My.Resources
             End Get
         End Property
 
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set(ByVal value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
-        End Property
-
         Friend ReadOnly Property _05_MO_Orgãos() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_05_MO_Orgãos", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_05_MO_Orgãos"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _05_Extraordinarios() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_05_Extraordinarios", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_05_Extraordinarios"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _05_NascenteFonte() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_05_NascenteFonte", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_05_NascenteFonte"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _05_ShuAntigo() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_05_ShuAntigo", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_05_ShuAntigo"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _05_ShuDorsais() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_05_ShuDorsais", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_05_ShuDorsais"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MS_ant_C() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MS_ant_C", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MS_ant_C"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MS_ant_G() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MS_ant_G", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MS_ant_G"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MS_ant_K() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MS_ant_K", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MS_ant_K"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MS_post_D() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MS_post_D", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MS_post_D"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MS_post_H() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MS_post_H", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MS_post_H"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MS_post_L() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MS_post_L", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MS_post_L"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MI_ant_E() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MI_ant_E", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MI_ant_E"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MI_ant_F() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MI_ant_F", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MI_ant_F"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MI_ant_N() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MI_ant_N", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MI_ant_N"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MI_post_I() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MI_post_I", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MI_post_I"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MI_post_J() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MI_post_J", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MI_post_J"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _06_MI_post_M() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_06_MI_post_M", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_06_MI_post_M"), System.Drawing.Bitmap)
             End Get
         End Property
     End Module

@@ -24,6 +24,15 @@ Public Class AtlasTests
         Next
     End Sub
 
+    ''' <summary>TRANSPARÊNCIA SIM makes the window 75 % opaque and NÃO makes it opaque again.</summary>
+    Private Shared Sub AssertSimAndNao(f As Form, sim As Button, nao As Button)
+        sim.PerformClick()
+        Assert.Equal(0.75, f.Opacity)
+        nao.PerformClick()
+        Assert.Equal(1.0, f.Opacity)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub Principais_EachChartButtonShowsItsChart()
         Dim f = Principais()
@@ -42,21 +51,13 @@ Public Class AtlasTests
     <Fact>
     Public Sub Principais_TransparenciaSimAndNao()
         Dim f = Principais()
-        f.ButTranspOK.PerformClick()
-        Assert.Equal(0.75, f.Opacity)
-        f.ButTranspNO.PerformClick()
-        Assert.Equal(1.0, f.Opacity)
-        f.Dispose()
+        AssertSimAndNao(f, f.ButTranspOK, f.ButTranspNO)
     End Sub
 
     <Fact>
     Public Sub Correspondentes_TransparenciaSimAndNao()
         Dim f = Correspondentes()
-        f.ButTranspOK.PerformClick()
-        Assert.Equal(0.75, f.Opacity)
-        f.ButTranspNO.PerformClick()
-        Assert.Equal(1.0, f.Opacity)
-        f.Dispose()
+        AssertSimAndNao(f, f.ButTranspOK, f.ButTranspNO)
     End Sub
 
     <Fact>
