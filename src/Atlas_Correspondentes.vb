@@ -8,20 +8,19 @@ Public Class Atlas_Correspondentes
     Private Sub Atlas_Correspondentes_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
     End Sub
     ''' <summary>
-    ''' The Handles clause, not the method name, ties this to Corresp_C. The MS pictures go with the
-    ''' Membro Superior group, and the MI ones with Membro Inferior.
+    ''' The MS pictures go with the Membro Superior group, and the MI ones with Membro Inferior.
     ''' </summary>
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Corresp_C.Click
+    Private Sub Corresp_C_Click(sender As System.Object, e As System.EventArgs) Handles Corresp_C.Click
         ' StretchImage fits every picture to the 635 by 493 viewer, whatever its own proportions.
         PictureBox1.Image = My.Resources._06_MS_ant_C
     End Sub
     ''' <summary>
     ''' This handles Corresp_E, which sits in the Membro Inferior group.
     ''' </summary>
-    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Corresp_E.Click
+    Private Sub Corresp_E_Click(sender As System.Object, e As System.EventArgs) Handles Corresp_E.Click
         PictureBox1.Image = My.Resources._06_MI_ant_E
     End Sub
-    Private Sub FECHAR_AN_Click(sender As System.Object, e As System.EventArgs) Handles FECHAR_Correspondente.Click
+    Private Sub FECHAR_Correspondente_Click(sender As System.Object, e As System.EventArgs) Handles FECHAR_Correspondente.Click
         Me.Close()
     End Sub
 

@@ -8,10 +8,7 @@ Public Class Atlas_Principais
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' Handles MO.Click ties this to the MO button even though the handler name does not match it.
-    ''' </summary>
-    Private Sub A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MO.Click
+    Private Sub MO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MO.Click
         Me.PictureBox1.Image = My.Resources._05_MO_Orgãos
     End Sub
 

@@ -19,7 +19,7 @@ Partial Class Diagnóstico
         Me.Label10 = New System.Windows.Forms.Label()
         Me.ButPlenitude = New System.Windows.Forms.Button()
         Me.ButSugestão = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.ButSair = New System.Windows.Forms.Button()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
@@ -64,7 +64,7 @@ Partial Class Diagnóstico
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.ButSugestãoE = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -215,17 +215,17 @@ Partial Class Diagnóstico
         Me.ButSugestão.Text = "Sugestão"
         Me.ButSugestão.UseVisualStyleBackColor = False
         '
-        'Button3
+        'ButSair
         '
-        Me.Button3.BackColor = System.Drawing.Color.Goldenrod
-        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.ForeColor = System.Drawing.Color.Black
-        Me.Button3.Location = New System.Drawing.Point(555, 185)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(77, 25)
-        Me.Button3.TabIndex = 13
-        Me.Button3.Text = "SAIR"
-        Me.Button3.UseVisualStyleBackColor = False
+        Me.ButSair.BackColor = System.Drawing.Color.Goldenrod
+        Me.ButSair.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButSair.ForeColor = System.Drawing.Color.Black
+        Me.ButSair.Location = New System.Drawing.Point(555, 185)
+        Me.ButSair.Name = "ButSair"
+        Me.ButSair.Size = New System.Drawing.Size(77, 25)
+        Me.ButSair.TabIndex = 13
+        Me.ButSair.Text = "SAIR"
+        Me.ButSair.UseVisualStyleBackColor = False
         '
         'CheckBox1
         '
@@ -685,14 +685,14 @@ Partial Class Diagnóstico
         '
         Me.GroupBox6.Controls.Add(Me.Label21)
         Me.GroupBox6.Controls.Add(Me.Label16)
-        Me.GroupBox6.Controls.Add(Me.Button1)
+        Me.GroupBox6.Controls.Add(Me.ButSugestãoE)
         Me.GroupBox6.Controls.Add(Me.LbSugE3)
         Me.GroupBox6.Controls.Add(Me.LbSugD3)
         Me.GroupBox6.Controls.Add(Me.LbSugE2)
         Me.GroupBox6.Controls.Add(Me.LbSugD2)
         Me.GroupBox6.Controls.Add(Me.LbSugE1)
         Me.GroupBox6.Controls.Add(Me.LbSugD1)
-        Me.GroupBox6.Controls.Add(Me.Button3)
+        Me.GroupBox6.Controls.Add(Me.ButSair)
         Me.GroupBox6.Controls.Add(Me.Label20)
         Me.GroupBox6.Controls.Add(Me.Label19)
         Me.GroupBox6.Controls.Add(Me.Label18)
@@ -728,16 +728,16 @@ Partial Class Diagnóstico
         Me.Label16.Text = "D"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button1
+        'ButSugestãoE
         '
-        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(536, 24)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(96, 32)
-        Me.Button1.TabIndex = 51
-        Me.Button1.Text = "Sugestão"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.ButSugestãoE.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ButSugestãoE.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButSugestãoE.Location = New System.Drawing.Point(536, 24)
+        Me.ButSugestãoE.Name = "ButSugestãoE"
+        Me.ButSugestãoE.Size = New System.Drawing.Size(96, 32)
+        Me.ButSugestãoE.TabIndex = 51
+        Me.ButSugestãoE.Text = "Sugestão"
+        Me.ButSugestãoE.UseVisualStyleBackColor = False
         '
         'Diagnóstico
         '

@@ -6,7 +6,7 @@ Partial Public Class Diagnóstico
     ''' suggestion labels on both sides. Only the exact combinations below are recognised. Any other
     ''' mix, such as CheckBox1 together with CheckBox2, shows "?" on both sides.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButPlenitude.Click
+    Private Sub ButPlenitude_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButPlenitude.Click
         LbSugD1.Text = ""
         LbSugD2.Text = ""
         LbSugD3.Text = ""

@@ -9,7 +9,7 @@ Partial Public Class Diagnóstico
     ''' matters because the tests overlap. Each case is caught by the first branch whose condition
     ''' holds.
     ''' </summary>
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles ButSugestão.Click
+    Private Sub ButSugestão_Click(sender As System.Object, e As System.EventArgs) Handles ButSugestão.Click
         ' Checked first so that an empty pulse with no organ shows only the fullness rule. Every
         ' later branch reached with no organ has a non-empty pulse. A padded fullness value takes
         ' the same case as its plain form.

@@ -10,7 +10,7 @@ Partial Public Class Diagnóstico
     ''' first match wins. An inner value that matches nothing leaves LbSugE1 and LbSugE2 as they
     ''' were; only the final Else clears all three.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub ButSugestãoE_Click(sender As System.Object, e As System.EventArgs) Handles ButSugestãoE.Click
 
         If LbPulsoE.Text = "" And LbMOE1.Text = "" Then
             If LbPlenE.Text = "YANG" Then

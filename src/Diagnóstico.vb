@@ -5,7 +5,7 @@ Partial Public Class Diagnóstico
     ''' Asks whether to use the suggestions shown, copies them to both record screens on Yes, and
     ''' closes this form whatever the answer.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub ButSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButSair.Click
 
         Dim resultado As Integer
         'Messagebox para o usuário decidir se ira usar as sugestões ou não

@@ -108,7 +108,7 @@ Public Class DiagnosticoTests
         Plenitude("13")
         D.RadButPulCarE.Checked = True
         D.ComboBoxMOE.SelectedIndex = 2
-        D.Button1.PerformClick()
+        D.ButSugestãoE.PerformClick()
         Assert.Equal({"Sed TA / Ton Cor e PC", "Sedar Int. Delgado", "Ton (I38/M31) e Sed (H2/L4)"}, SugE())
         Assert.Equal({"", "", ""}, SugD())
     End Sub
@@ -136,7 +136,7 @@ Public Class DiagnosticoTests
         If organ > 0 Then D.ComboBoxMOD.SelectedIndex = organ : D.ComboBoxMOE.SelectedIndex = organ
         SetSuggestions("old")
         D.ButSugestão.PerformClick()
-        D.Button1.PerformClick()
+        D.ButSugestãoE.PerformClick()
         Assert.Equal({line1, line2, line3}, SugD())
         Assert.Equal({line1, line2, line3}, SugE())
     End Sub

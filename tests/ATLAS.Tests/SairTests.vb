@@ -31,7 +31,7 @@ Public Class SairTests
         d.ButSugestão.PerformClick()
         d.RadButPulCarE.Checked = True
         d.ComboBoxMOE.SelectedIndex = 11
-        d.Button1.PerformClick()
+        d.ButSugestãoE.PerformClick()
         Return d
     End Function
 
@@ -39,7 +39,7 @@ Public Class SairTests
     Public Sub Sair_Yes_CopiesTheDiagnosisIntoBothRecordScreens()
         Dim d = Diagnostico()
         Answer("Yes")
-        d.Button3.PerformClick()
+        d.ButSair.PerformClick()
         Assert.True(d.IsDisposed)
 
         Dim principal = MyProject.Forms.Principal
@@ -65,7 +65,7 @@ Public Class SairTests
         MyProject.Forms.NovoCadastro.SugD_1Label1.Text = "kept"
         MyProject.Forms.EditaCadastro.DiagE_1Label1.Text = "kept"
         Answer("No")
-        d.Button3.PerformClick()
+        d.ButSair.PerformClick()
         Assert.True(d.IsDisposed)
         Assert.Equal("kept", MyProject.Forms.NovoCadastro.SugD_1Label1.Text)
         Assert.Equal("kept", MyProject.Forms.EditaCadastro.DiagE_1Label1.Text)
