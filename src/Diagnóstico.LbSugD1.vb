@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Partial Public Class Diagnóstico
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Empty body, so clicking LbSugD1 changes nothing on the form.

@@ -1,5 +1,4 @@
 Partial Public Class Diagnóstico
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Derives each side's fullness label from the five checkboxes, after clearing all six

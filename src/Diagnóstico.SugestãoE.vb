@@ -1,5 +1,4 @@
 Partial Public Class Diagnóstico
-    Inherits System.Windows.Forms.Form
 
 
     ''' <summary>

@@ -1,5 +1,4 @@
 Partial Public Class Diagnóstico
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Asks whether to use the suggestions shown, copies them to both record screens on Yes, and
