@@ -6,12 +6,9 @@ Partial Public Class Diagnóstico
     ''' </summary>
     Private Sub ButSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButSair.Click
 
-        Dim resultado As Integer
         'Messagebox para o usuário decidir se ira usar as sugestões ou não
-        resultado = MsgBox("Deseja usar as sugestões?", MsgBoxStyle.YesNo, "ATENÇÃO")
-
         ' Only Yes copies anything; No leaves both record screens exactly as they were.
-        If resultado = MsgBoxResult.Yes Then
+        If MsgBox("Deseja usar as sugestões?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
             ' NovoCadastro and EditaCadastro are used through their default form instances, so a
             ' copy of either form opened with New does not receive these values.
             NovoCadastro.SugD_1Label1.Text = LbSugD1.Text
