@@ -6,8 +6,9 @@ Partial Public Class Diagnóstico
     ''' suggestion lines. LbSugE1 holds the general treatment, LbSugE2 the organ treatment and
     ''' LbSugE3 the point pair for the pulse. Every test is an exact text match, so spacing and
     ''' accents in the labels must be exactly as written here. Branches are tried in order and the
-    ''' first match wins. An inner value that matches nothing leaves LbSugE1 and LbSugE2 as they
-    ''' were; only the final Else clears all three.
+    ''' first match wins. An organ that matches nothing leaves LbSugE1 and LbSugE2 as they were, and
+    ''' a fullness of "-" or "?" with neither pulse nor organ leaves all three; only the final Else
+    ''' clears them.
     ''' </summary>
     Private Sub ButSugestãoE_Click(sender As System.Object, e As System.EventArgs) Handles ButSugestãoE.Click
 
